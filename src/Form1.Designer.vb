@@ -69,7 +69,7 @@ Partial Class Form1
         Me.NumericUpDown_plus5.Increment = New Decimal(New Integer() {1, 0, 0, 131072})
         Me.NumericUpDown_plus5.Location = New System.Drawing.Point(228, 73)
         Me.NumericUpDown_plus5.Margin = New System.Windows.Forms.Padding(4)
-        Me.NumericUpDown_plus5.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.NumericUpDown_plus5.Maximum = New Decimal(New Integer() {1010, 0, 0, 0})
         Me.NumericUpDown_plus5.Name = "NumericUpDown_plus5"
         Me.NumericUpDown_plus5.ReadOnly = True
         Me.NumericUpDown_plus5.Size = New System.Drawing.Size(127, 22)
@@ -155,7 +155,7 @@ Partial Class Form1
         Me.NumericUpDown_plus25.Increment = New Decimal(New Integer() {1, 0, 0, 131072})
         Me.NumericUpDown_plus25.Location = New System.Drawing.Point(228, 105)
         Me.NumericUpDown_plus25.Margin = New System.Windows.Forms.Padding(4)
-        Me.NumericUpDown_plus25.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.NumericUpDown_plus25.Maximum = New Decimal(New Integer() {1010, 0, 0, 0})
         Me.NumericUpDown_plus25.Name = "NumericUpDown_plus25"
         Me.NumericUpDown_plus25.ReadOnly = True
         Me.NumericUpDown_plus25.Size = New System.Drawing.Size(127, 22)
@@ -177,7 +177,7 @@ Partial Class Form1
         Me.NumericUpDown_plus75.Increment = New Decimal(New Integer() {1, 0, 0, 131072})
         Me.NumericUpDown_plus75.Location = New System.Drawing.Point(228, 43)
         Me.NumericUpDown_plus75.Margin = New System.Windows.Forms.Padding(4)
-        Me.NumericUpDown_plus75.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.NumericUpDown_plus75.Maximum = New Decimal(New Integer() {1010, 0, 0, 0})
         Me.NumericUpDown_plus75.Name = "NumericUpDown_plus75"
         Me.NumericUpDown_plus75.ReadOnly = True
         Me.NumericUpDown_plus75.Size = New System.Drawing.Size(127, 22)
@@ -199,7 +199,7 @@ Partial Class Form1
         Me.NumericUpDown_plus10.Increment = New Decimal(New Integer() {1, 0, 0, 131072})
         Me.NumericUpDown_plus10.Location = New System.Drawing.Point(228, 13)
         Me.NumericUpDown_plus10.Margin = New System.Windows.Forms.Padding(4)
-        Me.NumericUpDown_plus10.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.NumericUpDown_plus10.Maximum = New Decimal(New Integer() {1010, 0, 0, 0})
         Me.NumericUpDown_plus10.Name = "NumericUpDown_plus10"
         Me.NumericUpDown_plus10.ReadOnly = True
         Me.NumericUpDown_plus10.Size = New System.Drawing.Size(127, 22)

@@ -17,6 +17,19 @@ Public Class Form1
         NumericUpDown_minus25.Value = Math.Round(Convert.ToDouble(NumericUpDown_cena.Value) * 0.9975, 5)
     End Sub
 
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Mono's NumericUpDown raises no DoubleClick of its own when double-clicked; only its inner
+        ' text box, Controls(1), does. Hand that on to each box's own DoubleClick handler.
+        AddHandler NumericUpDown_plus10.Controls(1).DoubleClick, AddressOf NumericUpDown_plus10_DoubleClick
+        AddHandler NumericUpDown_plus75.Controls(1).DoubleClick, AddressOf NumericUpDown_plus75_DoubleClick
+        AddHandler NumericUpDown_plus5.Controls(1).DoubleClick, AddressOf NumericUpDown_plus5_DoubleClick
+        AddHandler NumericUpDown_plus25.Controls(1).DoubleClick, AddressOf NumericUpDown_plus25_DoubleClick
+        AddHandler NumericUpDown_minus25.Controls(1).DoubleClick, AddressOf NumericUpDown_minus25_DoubleClick
+        AddHandler NumericUpDown_minus5.Controls(1).DoubleClick, AddressOf NumericUpDown_minus5_DoubleClick
+        AddHandler NumericUpDown_minus75.Controls(1).DoubleClick, AddressOf NumericUpDown_minus75_DoubleClick
+        AddHandler NumericUpDown_minus10.Controls(1).DoubleClick, AddressOf NumericUpDown_minus10_DoubleClick
+    End Sub
+
     ''' <summary>
     ''' All eight DoubleClick handlers share this pattern and copy their own box's Value, not its
     ''' displayed text.
